@@ -1,0 +1,30 @@
+Imports System.Data.SqlServerCe
+Public Class AddExpense
+
+    Private Sub AddExpense_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Panel1.Visible = False 'hide the editing panel until needed
+
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Validate and EndEdit commit the focused field and pending row; otherwise Update misses
+        ' the last edit.
+        Me.Validate()
+        Me.ExpensesBindingSource.EndEdit()
+        Me.ExpensesTableAdapter.Update(Me.AccountsDataSet.Expenses)
+        MsgBox("Expense Item Saved")
+        Me.Close()
+    End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        'fill vat combo
+        Me.VATRatesTableAdapter.Fill(Me.AccountsDataSet.VATRates)
+        ' ClearBeforeFill is True, so this discards unsaved Expenses rows.
+        Me.ExpensesTableAdapter.Fill(Me.AccountsDataSet.Expenses)
+
+
+        Panel1.Visible = True 'show the editing panel
+    End Sub
+End Class

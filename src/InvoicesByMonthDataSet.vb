@@ -1,0 +1,2 @@
+Partial Class InvoicesByMonthDataSet
+End Class
