@@ -419,7 +419,6 @@ Partial Class AddCustomer
         '
         Me.CategoryBindingSource.DataMember = "Category"
         Me.CategoryBindingSource.DataSource = Me.AccountsDataSet
-        Me.CategoryBindingSource.Sort = "Category Name"
         '
         'Label1
         '

@@ -19,7 +19,7 @@ Public Class UpdateCompanyDetails
         ' of this statement.
         Dim mySelectQuery As String = "UPDATE [Company] SET [Address 1] = @p2, [Address 2] = @p3, [Address 3] = @p4, [Address 4] = @p5, [Post Code] = @p6, [Phone] = @p7, [Fax] = @p8, [Mobile] = @p9, [Email] = @p10, [Website] = @p11, [Terms and Conditions] = @p12, [Contact Name] = @p13, [VAT Number] = @p14, [Company Registration Number] = @p15 WHERE (([Company Name] = @p16))"
 
-        Dim conString As String = "Data Source=" & "C:\Users\appuser\Desktop\Accounts.sdf"
+        Dim conString As String = "Data Source=|DataDirectory|\Accounts.sdf"
         myConnection = New SqlCeConnection(conString)
 
 

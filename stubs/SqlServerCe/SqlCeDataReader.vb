@@ -1,0 +1,188 @@
+' A stand-in for System.Data.SqlServerCe over SQLite (Mono.Data.Sqlite) for this program under Mono.
+' SqlCeDataReader: the rows of a SQLite reader, with REAL values read as Double (Mono.Data.Sqlite reads a REAL
+' column as Single, losing digits of amounts) so that they convert exactly into Decimal columns.
+Imports System.Data
+Imports System.Data.Common
+Imports Mono.Data.Sqlite
+
+Namespace System.Data.SqlServerCe
+
+    Friend NotInheritable Class SqlCeDataReader
+        Inherits DbDataReader
+
+        Private ReadOnly _command As SqliteCommand
+        Private ReadOnly _inner As SqliteDataReader
+
+        Friend Sub New(command As SqliteCommand, behavior As CommandBehavior)
+            _command = command
+            _inner = command.ExecuteReader(behavior)
+        End Sub
+
+        Public Overrides Function GetValue(ordinal As Integer) As Object
+            If _inner.GetFieldType(ordinal) Is GetType(Single) AndAlso Not _inner.IsDBNull(ordinal) Then
+                Return _inner.GetDouble(ordinal)
+            End If
+            Return _inner.GetValue(ordinal)
+        End Function
+
+        Public Overrides Function GetFieldType(ordinal As Integer) As Type
+            Dim type As Type = _inner.GetFieldType(ordinal)
+            Return If(type Is GetType(Single), GetType(Double), type)
+        End Function
+
+        Public Overrides Function GetSchemaTable() As DataTable
+            Dim schema As DataTable = _inner.GetSchemaTable()
+            schema.Columns(SchemaTableColumn.DataType).ReadOnly = False
+            For Each row As DataRow In schema.Rows
+                If row(SchemaTableColumn.DataType) Is GetType(Single) Then row(SchemaTableColumn.DataType) = GetType(Double)
+            Next
+            Return schema
+        End Function
+
+        Public Overrides Function GetValues(values As Object()) As Integer
+            Dim count As Integer = Math.Min(values.Length, FieldCount)
+            For i As Integer = 0 To count - 1
+                values(i) = GetValue(i)
+            Next
+            Return count
+        End Function
+
+        Default Public Overrides ReadOnly Property Item(ordinal As Integer) As Object
+            Get
+                Return GetValue(ordinal)
+            End Get
+        End Property
+
+        Default Public Overrides ReadOnly Property Item(name As String) As Object
+            Get
+                Return GetValue(GetOrdinal(name))
+            End Get
+        End Property
+
+        Public Overrides Sub Close()
+            _inner.Close()
+            _command.Dispose()
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then Close()
+            MyBase.Dispose(disposing)
+        End Sub
+
+        Public Overrides ReadOnly Property Depth As Integer
+            Get
+                Return _inner.Depth
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property FieldCount As Integer
+            Get
+                Return _inner.FieldCount
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property HasRows As Boolean
+            Get
+                Return _inner.HasRows
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property IsClosed As Boolean
+            Get
+                Return _inner.IsClosed
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property RecordsAffected As Integer
+            Get
+                Return _inner.RecordsAffected
+            End Get
+        End Property
+
+        Public Overrides Function Read() As Boolean
+            Return _inner.Read()
+        End Function
+
+        Public Overrides Function NextResult() As Boolean
+            Return _inner.NextResult()
+        End Function
+
+        Public Overrides Function GetEnumerator() As IEnumerator
+            Return New DbEnumerator(Me)
+        End Function
+
+        Public Overrides Function GetName(ordinal As Integer) As String
+            Return _inner.GetName(ordinal)
+        End Function
+
+        Public Overrides Function GetOrdinal(name As String) As Integer
+            Return _inner.GetOrdinal(name)
+        End Function
+
+        Public Overrides Function GetDataTypeName(ordinal As Integer) As String
+            Return _inner.GetDataTypeName(ordinal)
+        End Function
+
+        Public Overrides Function IsDBNull(ordinal As Integer) As Boolean
+            Return _inner.IsDBNull(ordinal)
+        End Function
+
+        Public Overrides Function GetBoolean(ordinal As Integer) As Boolean
+            Return _inner.GetBoolean(ordinal)
+        End Function
+
+        Public Overrides Function GetByte(ordinal As Integer) As Byte
+            Return _inner.GetByte(ordinal)
+        End Function
+
+        Public Overrides Function GetBytes(ordinal As Integer, dataOffset As Long, buffer As Byte(), bufferOffset As Integer, length As Integer) As Long
+            Return _inner.GetBytes(ordinal, dataOffset, buffer, bufferOffset, length)
+        End Function
+
+        Public Overrides Function GetChar(ordinal As Integer) As Char
+            Return _inner.GetChar(ordinal)
+        End Function
+
+        Public Overrides Function GetChars(ordinal As Integer, dataOffset As Long, buffer As Char(), bufferOffset As Integer, length As Integer) As Long
+            Return _inner.GetChars(ordinal, dataOffset, buffer, bufferOffset, length)
+        End Function
+
+        Public Overrides Function GetDateTime(ordinal As Integer) As Date
+            Return _inner.GetDateTime(ordinal)
+        End Function
+
+        Public Overrides Function GetDecimal(ordinal As Integer) As Decimal
+            Return _inner.GetDecimal(ordinal)
+        End Function
+
+        Public Overrides Function GetDouble(ordinal As Integer) As Double
+            Return _inner.GetDouble(ordinal)
+        End Function
+
+        Public Overrides Function GetFloat(ordinal As Integer) As Single
+            Return _inner.GetFloat(ordinal)
+        End Function
+
+        Public Overrides Function GetGuid(ordinal As Integer) As Guid
+            Return _inner.GetGuid(ordinal)
+        End Function
+
+        Public Overrides Function GetInt16(ordinal As Integer) As Short
+            Return _inner.GetInt16(ordinal)
+        End Function
+
+        Public Overrides Function GetInt32(ordinal As Integer) As Integer
+            Return _inner.GetInt32(ordinal)
+        End Function
+
+        Public Overrides Function GetInt64(ordinal As Integer) As Long
+            Return _inner.GetInt64(ordinal)
+        End Function
+
+        Public Overrides Function GetString(ordinal As Integer) As String
+            Return _inner.GetString(ordinal)
+        End Function
+
+    End Class
+
+End Namespace
