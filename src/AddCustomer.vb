@@ -65,6 +65,12 @@ Public Class AddCustomer
         Panel1.Visible = True
     End Sub
 
+    Private Sub CustomersBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles CustomersBindingSource.ListChanged
+        ' The navigator's Add new makes the new row current on .NET; Mono's BindingSource.AddNew
+        ' leaves the first row current, so the fields would be typed over that customer.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then CustomersBindingSource.Position = e.NewIndex
+    End Sub
+
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Validate pushes the focused box's text into its binding, and EndEdit commits the pending
         ' new row to the table. Without both, Update may send nothing or miss the last field

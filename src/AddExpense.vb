@@ -27,4 +27,10 @@ Public Class AddExpense
 
         Panel1.Visible = True 'show the editing panel
     End Sub
+
+    Private Sub ExpensesBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles ExpensesBindingSource.ListChanged
+        ' The navigator's Add new makes the new row current on .NET; Mono's BindingSource.AddNew leaves
+        ' the position on the first row, so the typed fields would overwrite that expense.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then Me.ExpensesBindingSource.Position = e.NewIndex
+    End Sub
 End Class

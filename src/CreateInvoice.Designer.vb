@@ -203,7 +203,7 @@ Partial Class CreateInvoice
         'YesNoBindingSource
         '
         Me.YesNoBindingSource.DataMember = "YesNo"
-        Me.YesNoBindingSource.DataSource = Me.YesNoDataSetBindingSource
+        Me.YesNoBindingSource.DataSource = Me.YesNoDataSet
         '
         'YesNoDataSetBindingSource
         '

@@ -19,6 +19,10 @@ Public Class CreateInvoice
 
         ' This only resolves if "No" exists in the YesNo table filled on load.
         PaidListBox.SelectedValue = "No"
+        ' Mono's EndEdit does not pull values set in code into their bindings (and its Validate is not
+        ' implemented), so they are handed on here; on .NET EndEdit would pull the same values.
+        Invoice_DateDateTimePicker.DataBindings("Value").WriteValue()
+        PaidListBox.DataBindings("SelectedValue").WriteValue()
 
         Me.Validate()
         ' EndEdit must run after the date and Paid values are set, or those values and the pending
@@ -34,6 +38,8 @@ Public Class CreateInvoice
         Invoice_DateDateTimePicker.Value = today
 
         PaidListBox.SelectedValue = "No"
+        Invoice_DateDateTimePicker.DataBindings("Value").WriteValue()
+        PaidListBox.DataBindings("SelectedValue").WriteValue()
         Me.Validate()
         Me.InvoicesBindingSource.EndEdit()
         Me.InvoicesTableAdapter.Update(Me.AccountsDataSet.Invoices)

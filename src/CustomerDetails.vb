@@ -14,7 +14,8 @@ Public Class CustomerDetails
     Private Sub CustomerDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CategoryTableAdapter.Fill(Me.AccountsDataSet.Category)
         Me.TitlesTableAdapter.Fill(Me.AccountsDataSet.Titles)
-
+        ' Filling the lists moves both combo boxes to their first item; show the customer's own again.
+        Me.CustomersBindingSource.ResetCurrentItem()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -74,7 +74,11 @@ Public Class FindCustomer
 
     Private Sub FindCustomer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TitlesTableAdapter.Fill(Me.AccountsDataSet.Titles)
+        ' Mono's grid, bound to the still empty table, takes the fill's first row for its new row and
+        ' adds a blank customer, listing none; so the grid is bound again after the fill.
+        Me.CustomersDataGridView.DataSource = Nothing
         Me.CustomersTableAdapter.Fill(Me.AccountsDataSet.Customers)
+        Me.CustomersDataGridView.DataSource = Me.CustomersBindingSource
 
     End Sub
 

@@ -10,7 +10,11 @@ Public Class FindExpense
 
     Private Sub FindExpense_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ClearBeforeFill is set, so Fill replaces rows rather than appending them.
+        ' The grid is bound again after the fill: Mono's grid, bound while the list was empty, misses
+        ' the rows a fill brings and adds an empty new row instead.
+        Me.ExpensesDataGridView.DataSource = Nothing
         Me.ExpensesTableAdapter.Fill(Me.AccountsDataSet.Expenses)
+        Me.ExpensesDataGridView.DataSource = Me.ExpensesBindingSource
 
     End Sub
 

@@ -256,7 +256,6 @@ Partial Class PayAnInvoice
         '
         Me.PaidListBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.InvoicesBindingSource1, "Paid", True))
         Me.PaidListBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedItem", Me.InvoicesBindingSource1, "Paid", True))
-        Me.PaidListBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedIndex", Me.InvoicesBindingSource1, "Paid", True))
         Me.PaidListBox.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PaidListBox.FormattingEnabled = True
         Me.PaidListBox.Items.AddRange(New Object() {"Yes", "No"})

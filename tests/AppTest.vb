@@ -109,6 +109,14 @@ Public MustInherit Class AppTest
         Return Application.OpenForms.OfType(Of T)().LastOrDefault(Function(f) f.Visible AndAlso Not f.IsDisposed)
     End Function
 
+    ''' <summary>Types into a bound control as a user does: the text, then the value handed on as the focus leaves it.</summary>
+    Protected Shared Sub Type(ByVal box As Control, ByVal text As String)
+        box.Text = text
+        For Each b As Binding In box.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
     Protected Function Db() As SqliteConnection
         Dim c As New SqliteConnection("Data Source=" & Path.Combine(Folder, "Accounts.sdf"))
         c.Open()
