@@ -12,6 +12,12 @@ Public Class Category
 
     End Sub
 
+    Private Sub CategoryBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles CategoryBindingSource.ListChanged
+        ' The navigator's Add new makes the new row current on .NET; Mono's BindingSource.AddNew leaves
+        ' the position where it was, so what is typed next would go into another row.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then Me.CategoryBindingSource.Position = e.NewIndex
+    End Sub
+
     Private Sub Category_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CategoryTableAdapter.Fill(Me.AccountsDataSet.Category)
 

@@ -416,6 +416,10 @@ Partial Class CompanyDetails
         'LogoTextBox
         '
         Me.LogoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Logo", True))
+        ' The box shows a stored logo as "Byte[] Array", which cannot be read back into the Logo column.
+        ' Mono validates every control when a form closes (.NET only the active one), so that failed
+        ' read cancelled the Close in Load that refuses a second create; Mono skips this box now.
+        Me.LogoTextBox.CausesValidation = False
         Me.LogoTextBox.Location = New System.Drawing.Point(254, 477)
         Me.LogoTextBox.Name = "LogoTextBox"
         Me.LogoTextBox.Size = New System.Drawing.Size(237, 20)

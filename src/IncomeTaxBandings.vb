@@ -13,6 +13,12 @@ Public Class IncomeTaxBandings
 
     End Sub
 
+    Private Sub Tax_BandingsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Tax_BandingsBindingSource.ListChanged
+        ' The navigator's Add new makes the new row current on .NET; Mono's BindingSource.AddNew leaves
+        ' the position where it was, so what is typed next would go into another row.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then Me.Tax_BandingsBindingSource.Position = e.NewIndex
+    End Sub
+
     Private Sub IncomeTaxBandings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Tax_BandingsTableAdapter.Fill(Me.AccountsDataSet.Tax_Bandings)
 

@@ -243,6 +243,9 @@ Partial Class VATRates
         '
         'VATRatesDataGridView
         '
+        ' Rates are added with the navigator's Add new. With the grid's own new row, Mono's grid throws
+        ' (NullReferenceException in CancelEdit) when Add new puts the first row into an empty list.
+        Me.VATRatesDataGridView.AllowUserToAddRows = False
         Me.VATRatesDataGridView.AllowUserToDeleteRows = False
         Me.VATRatesDataGridView.AutoGenerateColumns = False
         Me.VATRatesDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
@@ -251,7 +254,6 @@ Partial Class VATRates
         Me.VATRatesDataGridView.DataSource = Me.VATRatesBindingSource
         Me.VATRatesDataGridView.Location = New System.Drawing.Point(59, 90)
         Me.VATRatesDataGridView.Name = "VATRatesDataGridView"
-        Me.VATRatesDataGridView.ReadOnly = True
         Me.VATRatesDataGridView.Size = New System.Drawing.Size(215, 104)
         Me.VATRatesDataGridView.TabIndex = 2
         '
@@ -260,7 +262,6 @@ Partial Class VATRates
         Me.DataGridViewTextBoxColumn2.DataPropertyName = "VAT Rate"
         Me.DataGridViewTextBoxColumn2.HeaderText = "VAT Rate Percentages"
         Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
-        Me.DataGridViewTextBoxColumn2.ReadOnly = True
         '
         'Label1
         '

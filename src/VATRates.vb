@@ -68,6 +68,12 @@ Public Class VATRates
 
     End Sub
 
+    Private Sub VATRatesBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles VATRatesBindingSource.ListChanged
+        ' The navigator's Add new makes the new row current on .NET; Mono's BindingSource.AddNew leaves
+        ' the position where it was, so what is typed next would go into another row.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then Me.VATRatesBindingSource.Position = e.NewIndex
+    End Sub
+
     Private Sub VATRates_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ClearBeforeFill is set, so reloading replaces the rows instead of appending duplicates.
         Me.VATRatesTableAdapter.Fill(Me.AccountsDataSet.VATRates)
