@@ -23,17 +23,6 @@ Namespace Microsoft.Reporting.WinForms
     ''' <summary>The data sources of a LocalReport.</summary>
     Public Class ReportDataSourceCollection
         Inherits System.Collections.ObjectModel.Collection(Of ReportDataSource)
-
-        ''' <summary>The source with this name, or Nothing.</summary>
-        Default Public Overloads ReadOnly Property Item(ByVal name As String) As ReportDataSource
-            Get
-                For Each source As ReportDataSource In Me
-                    If String.Equals(source.Name, name, StringComparison.OrdinalIgnoreCase) Then Return source
-                Next
-                Return Nothing
-            End Get
-        End Property
-
     End Class
 
 End Namespace
