@@ -246,6 +246,7 @@ Partial Class PayAnInvoice
         'Date_PaidDateTimePicker
         '
         Me.Date_PaidDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InvoicesBindingSource1, "Date Paid", True))
+        AddHandler Me.Date_PaidDateTimePicker.DataBindings("Value").Format, AddressOf Me.Date_PaidFormat
         Me.Date_PaidDateTimePicker.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Date_PaidDateTimePicker.Location = New System.Drawing.Point(147, 198)
         Me.Date_PaidDateTimePicker.Name = "Date_PaidDateTimePicker"

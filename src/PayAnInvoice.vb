@@ -25,6 +25,11 @@ Public Class PayAnInvoice
         My.Forms.UnpaidInvoices.Show()
     End Sub
 
+    Private Sub Date_PaidFormat(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        ' An unpaid invoice has no Date Paid: .NET leaves the picker's date as it is, Mono throws on DBNull.
+        If e.Value Is DBNull.Value Then e.Value = Date_PaidDateTimePicker.Value
+    End Sub
+
     Private Sub PayAnInvoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Hidden until details are requested.
         Panel1.Visible = False

@@ -178,6 +178,8 @@ Public Class InvoiceTests
                Pump()
                Assert.True(pay.Panel1.Visible)
                Assert.Equal("PO-2", pay.Order_NumberLabel1.Text)
+               Assert.Equal(200D.ToString(), pay.Invoice_AmountLabel1.Text)
+               Assert.Equal(Date.Today.AddDays(20), CDate(pay.Due_DateLabel1.Text))
                Assert.Equal("No", pay.PaidListBox.SelectedItem)
                pay.PaidListBox.SelectedItem = "Yes"
                Leave(pay.PaidListBox)
