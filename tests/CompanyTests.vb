@@ -19,20 +19,23 @@ Public Class CompanyTests
     End Function
 
     ''' <summary>Answers the next file dialog as a user does: in its file name box types the folder and presses Open,
-    ''' then types the file's name and presses Open.</summary>
+    ''' then types the file's name and presses Open. It lets the dialog settle about 1.5 s before each step: pressed
+    ''' at once, Open waits on the thumbnail thread that Mono's dialog starts for its folder, which waits on the UI
+    ''' thread, and the test hangs.</summary>
     Private Shared Sub ChooseFileInTheNextDialog(ByVal fileName As String)
-        Dim watch As New Timer() With {.Interval = 50}
+        Dim steps As String() = {Path.GetDirectoryName(fileName), Path.GetFileName(fileName)}
+        Dim done As Integer = 0
+        Dim watch As New Timer() With {.Interval = 1500}
         AddHandler watch.Tick,
             Sub()
                 Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "DialogForm" AndAlso f.Visible)
                 If dialog Is Nothing Then Return
-                watch.Dispose()
                 Dim label As Label = dialog.Controls.OfType(Of Label)().First(Function(l) l.Text = "File name:")
                 Dim nameBox As ComboBox = dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.Top = label.Top)
                 Dim open As Button = dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open")
-                nameBox.Text = Path.GetDirectoryName(fileName)
-                open.PerformClick()
-                nameBox.Text = Path.GetFileName(fileName)
+                nameBox.Text = steps(done)
+                done += 1
+                If done = steps.Length Then watch.Dispose()
                 open.PerformClick()
             End Sub
         watch.Start()
