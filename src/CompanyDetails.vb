@@ -65,8 +65,8 @@ Public Class CompanyDetails
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'Checks if there is an image result before it tries to save
         Try
-            ' An empty logo box stops the save before any file or database work.
-            If LogoTextBox.Text = String.Empty Then
+            ' An empty logo box, or a logo not chosen with Search, stops the save before any file or database work.
+            If LogoTextBox.Text = String.Empty OrElse mImageFilePath Is Nothing Then
                 'If there is no image file, it will not save the data
                 MessageBox.Show("Please add an image to be your logo", "Missing Values", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
@@ -88,6 +88,7 @@ Public Class CompanyDetails
         'preview reader for image file
         mImageFile = Image.FromFile(mImageFilePath.ToString)
         ' Only the bytes in imgdata are inserted. The loaded image is not kept on the form.
+        mImageFile.Dispose()
         mImageFile = Nothing
 
         'code to save file to database
@@ -188,9 +189,11 @@ Public Class CompanyDetails
             'Message to tell user about successful insert
             MessageBox.Show("You have succesfully created your company details. If you need to change them please use the update link.", "Details Created")
         Catch ex As Exception
-            ' Every failure in the open or insert is reported as existing details, whatever its
-            ' cause, and the form stays open.
-            MessageBox.Show("You have already created you company details. Please use the update link to make amendments", "Data Error")
+            ' Every failure in the open or insert is reported with its own message, and the form
+            ' stays open.
+            insertcmd.Dispose()
+            dbcon.Close()
+            MessageBox.Show(ex.Message.ToString, "Data Error")
             Exit Sub
         End Try
 

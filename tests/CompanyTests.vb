@@ -97,7 +97,8 @@ Public Class CompanyTests
     End Sub
 
     <Fact>
-    Public Sub SaveWithAnEmptyLogoBoxWarnsAndStoresNothing()
+    Public Sub SaveWithAnEmptyOrTypedLogoBoxWarnsAndStoresNothing()
+        Dim logo As String = WriteLogo()
         Ui(Sub()
                OpenStartPage().Button9.PerformClick()
                Pump()
@@ -105,9 +106,12 @@ Public Class CompanyTests
                Type(form.Company_NameTextBox, "Acme Ltd")
                form.Button1.PerformClick()
                Pump()
+               Type(form.LogoTextBox, logo)
+               form.Button1.PerformClick()
+               Pump()
                Assert.Same(form, OpenForm(Of CompanyDetails)())
            End Sub)
-        Assert.Equal("Please add an image to be your logo", Assert.Single(Shown))
+        Assert.Equal({"Please add an image to be your logo", "Please add an image to be your logo"}, Shown)
         Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM Company"))
     End Sub
 
