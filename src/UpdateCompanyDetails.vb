@@ -98,6 +98,7 @@ Public Class UpdateCompanyDetails
         Catch ex As Exception
             'Occurs if there are any difficulties in executing the SQL statement
             MessageBox.Show(ex.Message.ToString, "Data Error")
+            myConnection.Close()
             ' Returning here keeps the form open so the user's edits stay on screen after a failed
             ' save.
             Return
