@@ -17,13 +17,13 @@ Public Class UpdateCompanyDetails
         ' Rows are matched on Company Name, so the name itself is never changed. If no row has
         ' that name, nothing is updated and the success message still shows. The logo is not part
         ' of this statement.
-        Dim mySelectQuery As String = "UPDATE [Company] SET [Address 1] = @p2, [Address 2] = @p3, [Address 3] = @p4, [Address 4] = @p5, [Post Code] = @p6, [Phone] = @p7, [Fax] = @p8, [Mobile] = @p9, [Email] = @p10, [Website] = @p11, [Terms and Conditions] = @p12, [Contact Name] = @p13, [VAT Number] = @p14, [Company Registration Number] = @p15 WHERE (([Company Name] = @p16))"
+        Dim myUpdateQuery As String = "UPDATE [Company] SET [Address 1] = @p2, [Address 2] = @p3, [Address 3] = @p4, [Address 4] = @p5, [Post Code] = @p6, [Phone] = @p7, [Fax] = @p8, [Mobile] = @p9, [Email] = @p10, [Website] = @p11, [Terms and Conditions] = @p12, [Contact Name] = @p13, [VAT Number] = @p14, [Company Registration Number] = @p15 WHERE (([Company Name] = @p16))"
 
         Dim conString As String = "Data Source=|DataDirectory|\Accounts.sdf"
         myConnection = New SqlCeConnection(conString)
 
 
-        Dim myCommand As New SqlCeCommand(mySelectQuery, myConnection)
+        Dim myCommand As New SqlCeCommand(myUpdateQuery, myConnection)
 
         ' Every parameter is declared as NVarChar of length 100, including the multiline terms and
         ' conditions.
@@ -107,7 +107,7 @@ Public Class UpdateCompanyDetails
         Close()
     End Sub
 
-    Private Sub CompanyDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub UpdateCompanyDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Fill must run first. The bound name box stays empty when the table has no row, and that
         ' is what the check below detects.
         Me.CompanyTableAdapter.Fill(Me.AccountsDataSet.Company)
