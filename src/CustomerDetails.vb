@@ -7,7 +7,7 @@ Public Class CustomerDetails
 
     End Sub
 
-    Friend Sub LoadOrders(ByVal CustomerID As String)
+    Friend Sub LoadCustomer(ByVal CustomerID As String)
         ' CLng throws unless CustomerID is numeric; the fill clears Customers first.
         Me.CustomersTableAdapter.FillByCustomerID(Me.AccountsDataSet.Customers, CLng(CustomerID))
     End Sub

@@ -1,7 +1,7 @@
 Public Class ExpenseDetails
 
     ' Called by FindExpense before Show, with the double-clicked row's ExpenseID.
-    Friend Sub LoadOrders(ByVal ExpenseID As String)
+    Friend Sub LoadExpense(ByVal ExpenseID As String)
 
         ExpensesTableAdapter.FillByExpenseID(Me.AccountsDataSet.Expenses, ExpenseID)
 

@@ -90,11 +90,11 @@ Public Class FindCustomer
         ' The cast holds because the binding source is bound to the typed Customers table.
         Dim customer As AccountsDataSet.CustomersRow = DirectCast(dr.Row, AccountsDataSet.CustomersRow)
 
-        Dim od As CustomerDetails
+        Dim CustomerRecordWindow As CustomerDetails
         ' A new details window each time, so several customers can be open at once.
-        od = New CustomerDetails
-        od.LoadOrders(CStr(customer.CustomerID))
-        od.Show()
+        CustomerRecordWindow = New CustomerDetails
+        CustomerRecordWindow.LoadCustomer(CStr(customer.CustomerID))
+        CustomerRecordWindow.Show()
 
     End Sub
 

@@ -26,7 +26,7 @@ Public Class FindExpense
         Dim myExpenseRow As AccountsDataSet.ExpensesRow = myExpenseRowView.Row
         Dim ExpenseRecordWindow As New ExpenseDetails
 
-        ExpenseRecordWindow.LoadOrders(CStr(myExpenseRow.ExpenseID))
+        ExpenseRecordWindow.LoadExpense(CStr(myExpenseRow.ExpenseID))
         ExpenseRecordWindow.Show()
     End Sub
 End Class

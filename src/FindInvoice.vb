@@ -14,7 +14,7 @@ Public Class FindInvoice
         Dim myInvoiceRow As AccountsDataSet.InvoicesRow = myInvoiceRowView.Row
         Dim InvoiceRecordWindow As New InvoiceDetails
 
-        InvoiceRecordWindow.LoadOrders(CStr(myInvoiceRow.InvoiceID))
+        InvoiceRecordWindow.LoadInvoice(CStr(myInvoiceRow.InvoiceID))
         InvoiceRecordWindow.Show()
     End Sub
 End Class

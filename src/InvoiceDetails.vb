@@ -1,6 +1,6 @@
 Public Class InvoiceDetails
 
-    Friend Sub LoadOrders(ByVal InvoiceID As String)
+    Friend Sub LoadInvoice(ByVal InvoiceID As String)
 
         InvoicesTableAdapter.FillByInvoiceID(AccountsDataSet.Invoices, InvoiceID)
 
